@@ -28,7 +28,7 @@ Public Class Form1
         ' tipo keeps its trailing space as part of the emulator command. cartella must name the
         ' same folder scanned below, since the emulator gets the image path relative to it.
         tipo = "/machine msx "
-        cartella = "MSX1"
+        cartella = "msx1"
         Botton1.Image = My.Resources.pulsante_giu1
         Botton2.Image = My.Resources.pulsante_su1
         Botton3.Image = My.Resources.pulsante_su1
@@ -181,7 +181,7 @@ Public Class Form1
         estensione = Microsoft.VisualBasic.Right(gioco, 3)
         Select Case estensione
             Case "dsk"
-                ' Builds, spacing aside, Mydir\bluemsx /machine msx /diskA "MSX1\game.dsk". The
+                ' Builds, spacing aside, Mydir\bluemsx /machine msx /diskA "msx1\game.dsk". The
                 ' image path is relative to cartella and quoted so a name with spaces stays one
                 ' argument.
                 vaigioco = Mydir & "\bluemsx " & tipo & " /diskA """ & cartella & "\" & gioco & """"
