@@ -4,7 +4,7 @@
 ''' <summary>
 ''' Drives the real Form1, shown, from a start folder that each test makes under the temp folder.
 ''' </summary>
-Public Class Form1Tests
+Partial Public Class Form1Tests
 
     Protected ReadOnly cartellaAvvio As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
 
