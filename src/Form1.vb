@@ -223,7 +223,7 @@ Public Class Form1
         ' The second shot, _0001, is enlarged in PictureBox3, while PictureBox1 enlarges _0000 in
         ' PictureBox4.
         giocoIMG = nomegioco & "_0001.png"
-        PictureBox3.Image = System.Drawing.Image.FromFile(Mydir & "\screenshots\" & giocoIMG)
+        PictureBox3.Image = System.Drawing.Image.FromFile(IO.Path.Combine(Mydir, "screenshots", giocoIMG))
         PictureBox3.Visible = True
 
     End Sub
@@ -245,7 +245,7 @@ Public Class Form1
         lunghezza = Len(gioco) - 4
         nomegioco = Microsoft.VisualBasic.Left(gioco, lunghezza)
         giocoIMG = nomegioco & "_0000.png"
-        PictureBox4.Image = System.Drawing.Image.FromFile(Mydir & "\screenshots\" & giocoIMG)
+        PictureBox4.Image = System.Drawing.Image.FromFile(IO.Path.Combine(Mydir, "screenshots", giocoIMG))
         PictureBox4.Visible = True
     End Sub
 
@@ -269,8 +269,8 @@ Public Class Form1
         giocoIMG1 = nomegioco & "_0000.png"
         giocoIMG2 = nomegioco & "_0001.png"
         ' Image.FromFile keeps each png open while its image is in use.
-        PictureBox1.Image = System.Drawing.Image.FromFile(Mydir & "\screenshots\" & giocoIMG1)
-        PictureBox2.Image = System.Drawing.Image.FromFile(Mydir & "\screenshots\" & giocoIMG2)
+        PictureBox1.Image = System.Drawing.Image.FromFile(IO.Path.Combine(Mydir, "screenshots", giocoIMG1))
+        PictureBox2.Image = System.Drawing.Image.FromFile(IO.Path.Combine(Mydir, "screenshots", giocoIMG2))
         PictureBox4.Image = PictureBox1.Image
         PictureBox3.Image = PictureBox2.Image
     End Sub
@@ -295,8 +295,8 @@ Public Class Form1
         nomegioco = Microsoft.VisualBasic.Left(gioco, lunghezza)
         giocoIMG1 = nomegioco & "_0000.png"
         giocoIMG2 = nomegioco & "_0001.png"
-        PictureBox1.Image = System.Drawing.Image.FromFile(Mydir & "\screenshots\" & giocoIMG1)
-        PictureBox2.Image = System.Drawing.Image.FromFile(Mydir & "\screenshots\" & giocoIMG2)
+        PictureBox1.Image = System.Drawing.Image.FromFile(IO.Path.Combine(Mydir, "screenshots", giocoIMG1))
+        PictureBox2.Image = System.Drawing.Image.FromFile(IO.Path.Combine(Mydir, "screenshots", giocoIMG2))
     End Sub
 
 End Class
