@@ -6,10 +6,10 @@
 ''' </summary>
 Partial Public Class Form1Tests
 
-    Protected ReadOnly cartellaAvvio As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly cartellaAvvio As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
 
     ''' <summary>Makes the start folder with the given files (empty), then builds and shows Form1 there.</summary>
-    Protected Function Avvia(ParamArray files() As String) As iMsx.Form1
+    Private Function Avvia(ParamArray files() As String) As iMsx.Form1
         Directory.CreateDirectory(cartellaAvvio)
         For Each nome In files
             Dim percorso = Path.Combine(cartellaAvvio, nome)
@@ -23,7 +23,7 @@ Partial Public Class Form1Tests
         Return form
     End Function
 
-    Protected Shared Function Controllo(form As Form, nome As String) As Object
+    Private Shared Function Controllo(form As Form, nome As String) As Object
         Return form.Controls(nome)
     End Function
 
