@@ -1,6 +1,3 @@
-Imports System.Drawing.Imaging
-Imports System.Reflection
-
 ''' <summary>
 ''' Previews and their full-size overlays through the real Form1, with screenshots made by the test.
 ''' </summary>

@@ -1,5 +1,3 @@
-Imports System.Runtime.CompilerServices
-
 ''' <summary>
 ''' Run through the real Form1, with the stand-in for the emulator (stubs/bluemsx) copied into the start folder.
 ''' </summary>
