@@ -173,7 +173,7 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         TextBox6.ForeColor = Color.Yellow
-        On Error Resume Next
+        On Error GoTo errore
         gioco = ListBox1.SelectedItem
         Dim estensione As String
         ' The match is case-sensitive. Only all-lowercase or all-uppercase extensions launch,
@@ -196,9 +196,12 @@ Public Class Form1
                 vaigioco = Mydir & "\bluemsx " & tipo & " /rom1  """ & cartella & "\" & gioco & """"
                 Shell(vaigioco, AppWinStyle.NormalFocus)
         End Select
-        ' The launcher closes whether or not a case matched, and Shell does not wait for the
-        ' emulator.
+        ' The launcher closes whether or not a case matched, unless the emulator fails to start,
+        ' and Shell does not wait for the emulator.
         Me.Close()
+        Exit Sub
+errore:
+        MsgBox(Err.Description, MsgBoxStyle.Critical)
     End Sub
 
     Public Sub immagines()

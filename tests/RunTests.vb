@@ -50,4 +50,22 @@ Partial Public Class Form1Tests
         Assert.False(File.Exists(logEmulatore))
     End Sub
 
+    <Fact>
+    Public Sub Run_WithoutTheEmulator_SaysSoAndStaysOpen()
+        Dim form = Avvia("msx1/game.dsk")
+        Controllo(form, "Botton1").PerformClick()
+        Dim avviso As Form = Nothing
+        Dim timer As New Timer With {.Interval = 300}
+        AddHandler timer.Tick, Sub()
+                                   Dim finestra = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
+                                   If finestra IsNot Nothing Then avviso = finestra : finestra.Close()
+                               End Sub
+        timer.Start()
+        Controllo(form, "Button1").PerformClick()
+        timer.Stop()
+        Assert.NotNull(avviso)
+        Assert.False(form.IsDisposed)
+        form.Close()
+    End Sub
+
 End Class
